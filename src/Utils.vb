@@ -1,7 +1,7 @@
 Imports System.Text
 Imports System.Data.SqlClient
-Imports MilaLia.Core
-Imports MilaLia.Core.[Shared]
+Imports InovarMais.Core
+Imports InovarMais.Core.[Shared]
 Public Class Utils
 
     Public Shared Function CheckCursoExiste(ByVal NomeCurso As String, ByVal AnoInicial As Integer, ByVal Duracao As Integer, ByVal IDSistemaEnsino As Integer, IDNivelEnsino As Integer) As Boolean

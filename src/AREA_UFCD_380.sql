@@ -1,0 +1,1 @@
+INSERT INTO [dbo].[C_Cursos_UFCD_Profissional] (CodigoArea, Area, CreatedOn, CreatedBy, ModifiedOn, ModifiedBy) VALUES ('380', 'Direito', GETDATE(), 'VersaoAtualizacao', GETDATE(), 'VersaoAtualizacao')
