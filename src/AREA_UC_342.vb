@@ -19,7 +19,7 @@ Public Class AREA_UC_342
     Public Shared Sub CriaAreaUC_342_342RA111(ByVal versaoAtualizacao As String)
         Dim designacao As String = ""
 
-        designacao = "Tecnico/a de Comunicação, Marketing, Relações-Públicas e Publicidade"
+        designacao = "Técnico/a de Comunicação, Marketing, Relações-Públicas e Publicidade"
         ' Uses the same "code;hours;title;credits" format as area 341, with credits = hours × 0.09
         ' (50 h gives 4.5, 25 h gives 2.25). Units 00031 to 00035, 00077 and 02724 also appear in
         ' the area 341 lists. A unit keeps one code and the same fields across areas.

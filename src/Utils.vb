@@ -101,9 +101,9 @@ Public Class Utils
 
             If codigoUFCD = "" Then Continue For
 
-            ' The set is not updated as lines are accepted, so a code repeated within listaUCs
-            ' reaches CriaUCs once per occurrence.
-            If Not codigosExistentes.Contains(codigoUFCD) Then
+            ' Each accepted code joins the set, so a code repeated within listaUCs reaches
+            ' CriaUCs only once.
+            If codigosExistentes.Add(codigoUFCD) Then
                 listaFiltrada.Add(linha)
             End If
         Next
@@ -187,7 +187,7 @@ Public Class Utils
             SQL.X(BdItem.Local, sqlUpdateModuloCurricular.ToString(), 6000, parametrosUpdateModuloCurricular)
         End If
 
-        CriaUCs(listaIgnorar, logVersao, codigoArea, codigoReferencial, nomeArea, nomeCurso)
+        CriaUCsSeNaoExiste(listaIgnorar, logVersao, codigoArea, codigoReferencial, nomeArea, nomeCurso)
     End Sub
 
     ''' <summary>
