@@ -33,7 +33,7 @@ Public Class AREA_UC_341
         ' 4.5 and 25 × 0.09 = 2.25, written with a dot as the decimal separator. Entries are in
         ' ascending code order, and no code repeats within a list. No title contains a semicolon,
         ' because the semicolon separates the fields.
-        Dim ucsCreated = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
+        Dim listaUCs = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
         "00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
@@ -71,7 +71,7 @@ Public Class AREA_UC_341
         ' A unit shared with other lists is written with the same hours, title and credits
         ' everywhere it appears. For example, 02700 is also listed in the events qualification of
         ' area 342. Keep the copies identical when one of them is edited.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "341", "341RA107", "Comércio", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "341", "341RA107", "Comércio", designacao)
 
     End Sub
     Public Shared Sub CriaAreaUC_341_341RA108(ByVal versaoAtualizacao As String)
@@ -81,7 +81,7 @@ Public Class AREA_UC_341
 
         ' Shares 00031, 00033, 00034 and 01155 with the other commerce lists, with identical
         ' fields. The units from 01803 on appear in no other list of this area.
-        Dim ucsCreated = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
+        Dim listaUCs = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
         "01155;25;Prestar informação sobre o setor do comércio e serviços;2.25",
@@ -114,7 +114,7 @@ Public Class AREA_UC_341
         "02723;50;Adotar práticas de gestão da qualidade em logística;4.5"}
         ' Uses the same area code and area name as the other commerce qualifications. Only the
         ' qualification code and the designation change.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "341", "341RA108", "Comércio", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "341", "341RA108", "Comércio", designacao)
     End Sub
     Public Shared Sub CriaAreaUC_341_341RA109(ByVal versaoAtualizacao As String)
         Dim designacao As String = ""
@@ -122,7 +122,7 @@ Public Class AREA_UC_341
         designacao = "Técnico/a de Vendas e Marketing"
         ' Combines units from 341RA107, such as 02683, 02689 and 02696, with its own sales and
         ' marketing units from 02724 to 02731, all in one ascending sequence.
-        Dim ucsCreated = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
+        Dim listaUCs = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
         "00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
@@ -156,7 +156,7 @@ Public Class AREA_UC_341
         "02729;25;Realizar o processo administrativo da venda;2.25",
         "02730;25;Realizar as operações do serviço pós-venda;2.25",
         "02731;50;Realizar o aprovisionamento e controlo de stocks;4.5"}
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "341", "341RA109", "Comércio", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "341", "341RA109", "Comércio", designacao)
     End Sub
 
 
@@ -166,7 +166,7 @@ Public Class AREA_UC_341
         designacao = "Técnico/a de Visual Merchandising"
         ' Units 02732 to 02756 belong to this qualification. 02732 is also listed by 342RA111 in
         ' area 342, with the same fields.
-        Dim ucsCreated = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
+        Dim listaUCs = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
         "00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
@@ -202,6 +202,6 @@ Public Class AREA_UC_341
         "02754;25;Implementar plano de visual merchandising para pop-up store;2.25",
         "02755;25;Implementar plano de visual merchandising para gamas premium;2.25",
         "02756;50;Expor produtos no espaço comercial com recurso a realidade virtual e a realidade aumentada;4.5"}
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "341", "341RA110", "Comércio", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "341", "341RA110", "Comércio", designacao)
     End Sub
 End Class

@@ -23,7 +23,7 @@ Public Class AREA_UC_342
         ' Uses the same "code;hours;title;credits" format as area 341, with credits = hours × 0.09
         ' (50 h gives 4.5, 25 h gives 2.25). Units 00031 to 00035, 00077 and 02724 also appear in
         ' the area 341 lists. A unit keeps one code and the same fields across areas.
-        Dim ucsCreated = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
+        Dim listaUCs = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
         "00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
@@ -58,7 +58,7 @@ Public Class AREA_UC_342
         "02765;25;Implementar as normas de segurança e saúde no trabalho em marketing e publicidade;2.25"}
         ' The qualification code 342RA111 begins with the area code "342" that is passed beside
         ' it.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "342", "342RA111", "Marketing e Publicidade", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "342", "342RA111", "Marketing e Publicidade", designacao)
     End Sub
 
 
@@ -71,7 +71,7 @@ Public Class AREA_UC_342
         designacao = "Técnico/a de Organização de Eventos"
         ' Takes 02700 from the commerce area, and 00293 and 02765 from 342RA111, with identical
         ' fields. Its own units run from 01636 to 01643 and from 04388 to 04415.
-        Dim ucsCreated = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
+        Dim listaUCs = New List(Of String) From {"00031;50;Criar e desenvolver ideias de negócio;4.5",
         "00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
@@ -121,6 +121,6 @@ Public Class AREA_UC_342
         "04415;50;Produzir conteúdos vídeo;4.5"}
         ' Entries stay in ascending code order with no repeats. A new unit goes in the position
         ' given by its code.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "342", "342RA172", "Marketing e Publicidade", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "342", "342RA172", "Marketing e Publicidade", designacao)
     End Sub
 End Class

@@ -18,7 +18,7 @@ Public Class AREA_UC_345
         designacao = "Técnico/a de Gestão e Administração"
         ' Uses the same four-field format, with credits = hours × 0.09, e.g. 50 h gives 4.5. Unit
         ' 00030 opens this list and appears in no other list of these areas.
-        Dim ucsCreated = New List(Of String) From {"00030;50;Participar em auditorias a sistemas de gestão;4.5",
+        Dim listaUCs = New List(Of String) From {"00030;50;Participar em auditorias a sistemas de gestão;4.5",
         "00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
@@ -53,7 +53,7 @@ Public Class AREA_UC_345
         ' Units 00032 to 00034, 00295, 00297, 00311 to 00322, 00647, 00705, 01998, 02400, 02404,
         ' 02415 and 02416 are shared with 345RA096 under identical fields. A change to one copy
         ' needs the same change in the other.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "345", "345RA113", "Gestão e Administração", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "345", "345RA113", "Gestão e Administração", designacao)
 
     End Sub
 
@@ -63,7 +63,7 @@ Public Class AREA_UC_345
         designacao = "Técnico/a de Gestão de Pessoas"
         ' The people-management units run from 02399 to 02414 without gaps. The list also includes
         ' 02415 and 02416, which are shared with 345RA113.
-        Dim ucsCreated = New List(Of String) From {"00032;50;Elaborar o plano de negócios;4.5",
+        Dim listaUCs = New List(Of String) From {"00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
         "00035;25;Desenvolver competências pessoais e criativas;2.25",
@@ -100,7 +100,7 @@ Public Class AREA_UC_345
         "02416;50;Aplicar sistemas de gestão da sustentabilidade organizacional;4.5"}
         ' The qualification code keeps the area prefix "345". Keep it matching the area code
         ' passed before it.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "345", "345RA096", "Gestão e Administração", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "345", "345RA096", "Gestão e Administração", designacao)
     End Sub
 
 End Class

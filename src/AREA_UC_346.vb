@@ -21,7 +21,7 @@ Public Class AREA_UC_346
         ' Uses the same "code;hours;title;credits" format, with credits = hours × 0.09 (25 h gives
         ' 2.25). Units 02403 and 02781 come from the area 345 lists and must keep the same fields
         ' there and here. This qualification's own units run from 03920 to 03940 without gaps.
-        Dim ucsCreated = New List(Of String) From {"00032;50;Elaborar o plano de negócios;4.5",
+        Dim listaUCs = New List(Of String) From {"00032;50;Elaborar o plano de negócios;4.5",
         "00033;50;Comunicar e interagir em contexto profissional;4.5",
         "00034;50;Colaborar e trabalhar em equipa;4.5",
         "00035;25;Desenvolver competências pessoais e criativas;2.25",
@@ -66,7 +66,7 @@ Public Class AREA_UC_346
         "03940;50;Aplicar estratégias de venda, negociação e comercialização;4.5"}
         ' The qualification code 346RA153 begins with the area code "346" that is passed beside
         ' it.
-        Utils.CriaUCsSeNaoExiste(ucsCreated, versaoAtualizacao, "346", "346RA153", "Secretariado e Trabalho Administrativo", designacao)
+        Utils.CriaUCsSeNaoExiste(listaUCs, versaoAtualizacao, "346", "346RA153", "Secretariado e Trabalho Administrativo", designacao)
     End Sub
 
 End Class
